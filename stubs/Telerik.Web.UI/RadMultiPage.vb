@@ -25,5 +25,13 @@ Namespace Telerik.Web.UI
                 writer.AddStyleAttribute(HtmlTextWriterStyle.Display, "none")
             End If
         End Sub
+
+        Protected Overrides Sub RenderContents(writer As HtmlTextWriter)
+            ' Mono's multi-line TextBox writes the writer's indent into its text: render the page view's content unindented.
+            Dim indent As Integer = writer.Indent
+            writer.Indent = 0
+            MyBase.RenderContents(writer)
+            writer.Indent = indent
+        End Sub
     End Class
 End Namespace
