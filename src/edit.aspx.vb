@@ -29,4 +29,62 @@ Partial Public Class admin_sitelocations_edit
     Protected WithEvents RequiredFieldValidator2 As RequiredFieldValidator
     Protected WithEvents ValidationSummary1 As ValidationSummary
     Protected WithEvents form1 As HtmlForm
+
+    Private SiteLocationID As Integer
+
+    Private Function Connect() As NpgsqlConnection
+        Dim connection As New NpgsqlConnection(ConfigurationManager.ConnectionStrings("SiteLocations").ConnectionString)
+        connection.Open()
+        Return connection
+    End Function
+
+    Private Sub Page_Load(sender As Object, e As EventArgs) Handles Me.Load
+        Integer.TryParse(Request.QueryString("id"), SiteLocationID)
+        If IsPostBack Then Return
+        Using connection As NpgsqlConnection = Connect(),
+              command As New NpgsqlCommand("SELECT site_location, in_transit_key, poll_frequency, maintenance_start, maintenance_finish, allowed_ip_ranges FROM site_locations WHERE id = @id", connection)
+            command.Parameters.AddWithValue("id", SiteLocationID)
+            Using reader As NpgsqlDataReader = command.ExecuteReader()
+                If Not reader.Read() Then
+                    Response.StatusCode = 404
+                    Response.End()
+                End If
+                SiteID.Text = SiteLocationID.ToString()
+                SiteLocation.Text = reader.GetString(0)
+                InTransitKey.Text = reader.GetString(1)
+                PollFrequency.SelectedValue = reader.GetInt32(2).ToString()
+                MaintenanceStart.SelectedValue = reader.GetInt32(3).ToString("00")
+                MaintenanceFinish.SelectedValue = reader.GetInt32(4).ToString("00")
+                AllowedIPRanges.Text = reader.GetString(5)
+            End Using
+        End Using
+    End Sub
+
+    Private Sub GenerateNewKeyButton_Click(sender As Object, e As EventArgs) Handles GenerateNewKeyButton.Click
+        Dim key(31) As Byte
+        Using generator As New RNGCryptoServiceProvider()
+            generator.GetBytes(key)
+        End Using
+        InTransitKey.Text = Convert.ToBase64String(key)
+    End Sub
+
+    Private Sub SaveButton_Click(sender As Object, e As EventArgs) Handles SaveButton.Click
+        If Not IsValid Then Return
+        Using connection As NpgsqlConnection = Connect(),
+              command As New NpgsqlCommand("UPDATE site_locations SET site_location = @name, in_transit_key = @key, poll_frequency = @poll, maintenance_start = @start, maintenance_finish = @finish, allowed_ip_ranges = @ranges WHERE id = @id", connection)
+            command.Parameters.AddWithValue("name", SiteLocation.Text)
+            command.Parameters.AddWithValue("key", InTransitKey.Text)
+            command.Parameters.AddWithValue("poll", CInt(PollFrequency.SelectedValue))
+            command.Parameters.AddWithValue("start", CInt(MaintenanceStart.SelectedValue))
+            command.Parameters.AddWithValue("finish", CInt(MaintenanceFinish.SelectedValue))
+            command.Parameters.AddWithValue("ranges", AllowedIPRanges.Text)
+            command.Parameters.AddWithValue("id", SiteLocationID)
+            command.ExecuteNonQuery()
+        End Using
+        Response.Redirect(Request.RawUrl)
+    End Sub
+
+    Private Sub CancelButton_Click(sender As Object, e As EventArgs) Handles CancelButton.Click
+        Response.Redirect(Request.RawUrl)
+    End Sub
 End Class
