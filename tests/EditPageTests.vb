@@ -1,5 +1,5 @@
 Public Class EditPageTests
-    Private Shared ReadOnly Site As String = If(Environment.GetEnvironmentVariable("SITE_URL"), "http://127.0.0.1:8080") & "/admin/sitelocations/edit.aspx?id="
+    Private Shared ReadOnly Site As String = "http://127.0.0.1:" & If(Environment.GetEnvironmentVariable("PORT"), "8080") & "/admin/sitelocations/edit.aspx?id="
     Private Const Database As String = "Host=localhost;Database=sitelocations;Username=sitelocations;Password=sitelocations"
     Private Shared ReadOnly Client As New HttpClient()
 
