@@ -46,8 +46,7 @@ Public Class admin_sitelocations_edit_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control3() As HtmlTitle
-        Dim ctrl As New HtmlTitle()
-        Return ctrl
+        Return New HtmlTitle()
     End Function
 
     <DebuggerNonUserCode()>
@@ -63,9 +62,8 @@ Public Class admin_sitelocations_edit_aspx
         Dim ctrl As New HtmlHead("head")
         Me.Head1 = ctrl
         ctrl.ID = "Head1"
-        Dim link As HtmlLink = Me.__BuildControl__control2()
         Dim parser As IParserAccessor = CType(ctrl, IParserAccessor)
-        parser.AddParsedSubObject(link)
+        parser.AddParsedSubObject(Me.__BuildControl__control2())
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "<script type=""text/javascript"" src=""/App_JScript/jquery-1.9.1.min.js""></script>" & vbCrLf & "<script type=""text/javascript"" src=""/App_JScript/cs_library-8136.min.js""></script>" & vbCrLf & "    "))
         parser.AddParsedSubObject(Me.__BuildControl__control3())
         parser.AddParsedSubObject(Me.__BuildControllitHead())
@@ -91,8 +89,7 @@ Public Class admin_sitelocations_edit_aspx
 
     <DebuggerNonUserCode()>
     Private Sub __BuildControl__control6(ByVal __ctrl As Global.Telerik.Web.UI.AjaxUpdatedControlsCollection)
-        Dim updated As Global.Telerik.Web.UI.AjaxUpdatedControl = Me.__BuildControl__control7()
-        __ctrl.Add(updated)
+        __ctrl.Add(Me.__BuildControl__control7())
     End Sub
 
     <DebuggerNonUserCode()>
@@ -105,8 +102,7 @@ Public Class admin_sitelocations_edit_aspx
 
     <DebuggerNonUserCode()>
     Private Sub __BuildControl__control4(ByVal __ctrl As Global.Telerik.Web.UI.AjaxSettingsCollection)
-        Dim setting As Global.Telerik.Web.UI.AjaxSetting = Me.__BuildControl__control5()
-        __ctrl.Add(setting)
+        __ctrl.Add(Me.__BuildControl__control5())
     End Sub
 
     <DebuggerNonUserCode()>
